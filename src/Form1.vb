@@ -29,7 +29,7 @@ Public Class Form1
         SSS = TextBox3.Text
         ' Up to three trailing empty lines are dropped below; an empty line elsewhere fails the
         ' numeric check.
-        LLines = Split(SSS, vbCrLf)
+        LLines = Split(Replace(SSS, vbCrLf, vbLf), vbLf)
         I3 = UBound(LLines) + 1
         If I3 < 2 Then
             TextBox5.Text = "At least two numbers must be entered"

@@ -31,9 +31,15 @@ Public Class Form1Tests
         Assert.Equal(0.881287, Result(4))
     End Sub
 
+    <Fact>
+    Public Sub Button2ReadsLinesEndedByLineFeedAlone()
+        Assert.Equal(2, Probabilities("0" & vbLf & "5" & vbLf & "7").Length)
+    End Sub
+
     <Theory>
     <InlineData("38", "At least two numbers must be entered")>
     <InlineData("38" & vbCrLf & "-3", "String number 2 - is less then 0")>
+    <InlineData("3" & vbLf & "x", "String number 2 - is not a number")>
     Public Sub Button2RejectsBadInput(Values As String, Message As String)
         F.Controls("TextBox3").Text = Values
         Assert.Equal({Message}, Click("Button2"))
