@@ -85,10 +85,10 @@ Public Class Form1
             MyPuasson()
             'Максимальное значение настраивается 
 
-            For MinNumber = 0 To 1 + Ljambda * 2
-                ' Both counts run from 0 to 1 + 2*Ljambda (0..76 for 37.5), so mass beyond that
-                ' square is left out.
-                For MaxNumber = 0 To 1 + Ljambda * 2
+            For MinNumber = 0 To (2 * Ljambda) + 100
+                ' Both counts run from 0 to 2*Ljambda + 100, as in Button3_Click, so that the sum
+                ' is complete.
+                For MaxNumber = 0 To (2 * Ljambda) + 100
                     Dim SummAB1 As Double = P(MinNumber) * P(MaxNumber)
                     ' The sum is P(|X-Y| <= observed gap) for two independent Poisson counts with
                     ' mean Ljambda.
@@ -101,11 +101,14 @@ Public Class Form1
         Next
     End Sub
     Public Sub MyPuasson()
-        ' P(L) = P(L-1)*Ljambda/L fills all 11112 entries from one Exp call.
-        P(0) = Math.Exp(-Ljambda)
+        ' P(L) = P(L-1)*Ljambda/L fills all 11112 entries, carried in logarithms so that
+        ' Exp(-Ljambda) cannot underflow to 0 for large Ljambda.
+        Dim LogP As Double = -Ljambda
+        P(0) = Math.Exp(LogP)
         Dim L As Integer = 0
         For L = 1 To 11111
-            P(L) = P(L - 1) * Ljambda / L
+            LogP = LogP + Math.Log(Ljambda / L)
+            P(L) = Math.Exp(LogP)
         Next
     End Sub
 

@@ -36,6 +36,13 @@ Public Class Form1Tests
         Assert.Equal(2, Probabilities("0" & vbLf & "5" & vbLf & "7").Length)
     End Sub
 
+    <Fact>
+    Public Sub Button2SumsTheWholeDistributionForSmallAndLargeCounts()
+        Dim Result = Probabilities("0" & vbCrLf & "5" & vbCrLf & "1000" & vbCrLf & "1010")
+        Assert.Equal(0.984529, Result(0))
+        Assert.Equal(0.185187, Result(2))
+    End Sub
+
     <Theory>
     <InlineData("38", "At least two numbers must be entered")>
     <InlineData("38" & vbCrLf & "-3", "String number 2 - is less then 0")>
@@ -47,6 +54,7 @@ Public Class Form1Tests
 
     <Theory>
     <InlineData("38.5", 178, 0.045538, 0.136021)>
+    <InlineData("1000", 2101, 0.008921, 0.026759)>
     Public Sub Button3ListsDistributionFunction(Mean As String, Count As Integer, F0 As Double, F1 As Double)
         F.Controls("TextBox7").Text = Mean
         Dim Result = Click("Button3").Select(Function(Line) Line.Split(" "c)).ToArray()
