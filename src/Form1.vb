@@ -69,6 +69,10 @@ Public Class Form1
                 TextBox5.Text = "String number " & I.ToString & " - is less then 0"
                 Exit Sub
             End If
+            If SamplingNumbers(I) > 3000 Then
+                TextBox5.Text = "String number " & I.ToString & " - is more than 3000"
+                Exit Sub
+            End If
         Next I
 
 
@@ -127,6 +131,11 @@ Public Class Form1
         If Ljambda > 0 Then
         Else
             TextBox5.Text = "Mean value must be positive"
+            Exit Sub
+        End If
+        ' The loops below read P up to index 2*Ljambda + 100.
+        If (2 * Ljambda) + 100 > UBound(P) Then
+            TextBox5.Text = "Mean value must not exceed 5505.5"
             Exit Sub
         End If
         Dim StrStrng1 As New System.Text.StringBuilder("")
