@@ -17,7 +17,7 @@ Public Class Form1
         Dim NotNumbers As Boolean
         Dim LLines() As String 'Массив строк чисел
 
-        Dim MinNumber, MaxNumber As Integer
+        Dim NumberA, NumberB As Integer
         Dim L As Integer
 
 
@@ -25,7 +25,7 @@ Public Class Form1
 
         'Собираем всё в массив чисел 
         Dim SamplingNumbers(9999) As Integer
-        Dim Diff As Integer
+        Dim PairSum As Integer
         SSS = TextBox3.Text
         ' Up to three trailing empty lines are dropped below; an empty line elsewhere fails the
         ' numeric check.
@@ -79,24 +79,23 @@ Public Class Form1
         TextBox5.Text = ""
         'O.K.
         For I = 1 To I3 - 1
-            ' Diff holds the sum of the pair, so Ljambda is their average: 38 and 37 give 37.5,
-            ' with an observed gap of 1.
-            Diff = SamplingNumbers(I) + SamplingNumbers(I + 1)
-            Ljambda = Diff / 2
+            ' Ljambda is the average of the pair: 38 and 37 give 37.5, with an observed gap of 1.
+            PairSum = SamplingNumbers(I) + SamplingNumbers(I + 1)
+            Ljambda = PairSum / 2
             ' MyPuasson must run after Ljambda is set, as it fills P from that value.
             Dim SummAB As Double = 0
             'Вычисляем формируем и вычисляем Пуассоновский массив
             MyPuasson()
             'Максимальное значение настраивается 
 
-            For MinNumber = 0 To (2 * Ljambda) + 100
+            For NumberA = 0 To (2 * Ljambda) + 100
                 ' Both counts run from 0 to 2*Ljambda + 100, as in Button3_Click, so that the sum
                 ' is complete.
-                For MaxNumber = 0 To (2 * Ljambda) + 100
-                    Dim SummAB1 As Double = P(MinNumber) * P(MaxNumber)
+                For NumberB = 0 To (2 * Ljambda) + 100
+                    Dim SummAB1 As Double = P(NumberA) * P(NumberB)
                     ' The sum is P(|X-Y| <= observed gap) for two independent Poisson counts with
                     ' mean Ljambda.
-                    If Math.Abs(MinNumber - MaxNumber) <= Math.Abs(SamplingNumbers(I) - SamplingNumbers(I + 1)) Then
+                    If Math.Abs(NumberA - NumberB) <= Math.Abs(SamplingNumbers(I) - SamplingNumbers(I + 1)) Then
                         SummAB = SummAB + SummAB1
                     End If
                 Next
