@@ -13,12 +13,9 @@ Public Class Form1
 
         Dim I As Integer 'Общий счётчик
         Dim I3 As Integer ' Количество чисел во входной строке
-        Dim SSS As String ' Считавшая строка
-        Dim NotNumbers As Boolean
         Dim LLines() As String 'Массив строк чисел
 
         Dim NumberA, NumberB As Integer
-        Dim L As Integer
 
 
         'Поступил запрос на вычисление вероятности выборки
@@ -26,10 +23,9 @@ Public Class Form1
         'Собираем всё в массив чисел 
         Dim SamplingNumbers(9999) As Integer
         Dim PairSum As Integer
-        SSS = TextBox3.Text
         ' Up to three trailing empty lines are dropped below; an empty line elsewhere fails the
         ' numeric check.
-        LLines = Split(Replace(SSS, vbCrLf, vbLf), vbLf)
+        LLines = Split(Replace(TextBox3.Text, vbCrLf, vbLf), vbLf)
         I3 = UBound(LLines) + 1
         If I3 < 2 Then
             TextBox5.Text = "At least two numbers must be entered"
@@ -56,8 +52,7 @@ Public Class Form1
 
         'Собираем всё в массив чисел 
         For I = 1 To I3
-            NotNumbers = IsNumeric(LLines(I - 1))
-            If NotNumbers Then
+            If IsNumeric(LLines(I - 1)) Then
             Else
                 TextBox5.Text = "String number " & I.ToString & " - is not a number"
                 Exit Sub
@@ -92,11 +87,10 @@ Public Class Form1
                 ' Both counts run from 0 to 2*Ljambda + 100, as in Button3_Click, so that the sum
                 ' is complete.
                 For NumberB = 0 To (2 * Ljambda) + 100
-                    Dim SummAB1 As Double = P(NumberA) * P(NumberB)
                     ' The sum is P(|X-Y| <= observed gap) for two independent Poisson counts with
                     ' mean Ljambda.
                     If Math.Abs(NumberA - NumberB) <= Math.Abs(SamplingNumbers(I) - SamplingNumbers(I + 1)) Then
-                        SummAB = SummAB + SummAB1
+                        SummAB = SummAB + P(NumberA) * P(NumberB)
                     End If
                 Next
             Next
